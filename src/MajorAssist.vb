@@ -1,0 +1,16 @@
+Imports System.Windows.Forms
+
+Public Class MajorAssist
+    ''' <summary>
+    ''' Wired by Handles MyBase.Load despite its name; Fill replaces any rows already in Major.
+    ''' </summary>
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.MajorTableAdapter.Fill(Me.EresumeDataSet.Major)
+
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        ' DataGridView のコンテンツをクリップボードにコピー
+        Clipboard.SetDataObject(DataGridView1.GetClipboardContent())
+    End Sub
+End Class
