@@ -12,4 +12,5 @@ Module MainMode
     Public MainWrite As eWrite           '編集モードメニュー
     Public MainWord As eWord             '診断モードメニュー
     Public MainBasicInfo As BasicInfo    '基本情報の編集
+    Public KKPassword As String          'パスワードが一致すれば"OK"
 End Module
