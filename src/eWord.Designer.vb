@@ -50,6 +50,7 @@ Partial Class eWord
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopCenter
         DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
@@ -84,8 +85,8 @@ Partial Class eWord
         '
         'VerbBindingSource
         '
-        Me.VerbBindingSource.DataMember = "Verb"
         Me.VerbBindingSource.DataSource = Me.EresumeDataSet1BindingSource
+        Me.VerbBindingSource.DataMember = "Verb"
         '
         'EresumeDataSet1BindingSource
         '
