@@ -172,6 +172,10 @@ Namespace eresumeDataSetTableAdapters
         Public Sub New()
             MyBase.New("Job")
         End Sub
+
+        Public Function FillByID(dataTable As DataTable, ID As Integer) As Integer
+            Return Fill(dataTable, "SELECT * FROM Job WHERE ID = ?", ID)
+        End Function
     End Class
 
     Public Class JobDBTableAdapter
