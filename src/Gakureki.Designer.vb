@@ -947,7 +947,7 @@ Partial Class Gakureki
         '
         'Qualification1DataGridViewTextBoxColumn
         '
-        Me.Qualification1DataGridViewTextBoxColumn.DataPropertyName = "Qualification5"
+        Me.Qualification1DataGridViewTextBoxColumn.DataPropertyName = "Qualification1"
         Me.Qualification1DataGridViewTextBoxColumn.HeaderText = "Qualification1"
         Me.Qualification1DataGridViewTextBoxColumn.MaxInputLength = 250
         Me.Qualification1DataGridViewTextBoxColumn.Name = "Qualification1DataGridViewTextBoxColumn"
@@ -955,7 +955,7 @@ Partial Class Gakureki
         '
         'Qualification2
         '
-        Me.Qualification2.DataPropertyName = "Qualification1"
+        Me.Qualification2.DataPropertyName = "Qualification2"
         Me.Qualification2.HeaderText = "Qualification2"
         Me.Qualification2.MaxInputLength = 200
         Me.Qualification2.Name = "Qualification2"
@@ -999,7 +999,7 @@ Partial Class Gakureki
         '
         'Qualification3DataGridViewTextBoxColumn
         '
-        Me.Qualification3DataGridViewTextBoxColumn.DataPropertyName = "Qualification2"
+        Me.Qualification3DataGridViewTextBoxColumn.DataPropertyName = "Qualification3"
         Me.Qualification3DataGridViewTextBoxColumn.HeaderText = "Qualification3"
         Me.Qualification3DataGridViewTextBoxColumn.MaxInputLength = 200
         Me.Qualification3DataGridViewTextBoxColumn.Name = "Qualification3DataGridViewTextBoxColumn"
@@ -1007,7 +1007,7 @@ Partial Class Gakureki
         '
         'Qualification4DataGridViewTextBoxColumn
         '
-        Me.Qualification4DataGridViewTextBoxColumn.DataPropertyName = "Qualification3"
+        Me.Qualification4DataGridViewTextBoxColumn.DataPropertyName = "Qualification4"
         Me.Qualification4DataGridViewTextBoxColumn.HeaderText = "Qualification4"
         Me.Qualification4DataGridViewTextBoxColumn.MaxInputLength = 200
         Me.Qualification4DataGridViewTextBoxColumn.Name = "Qualification4DataGridViewTextBoxColumn"
@@ -1015,7 +1015,7 @@ Partial Class Gakureki
         '
         'Qualification5DataGridViewTextBoxColumn1
         '
-        Me.Qualification5DataGridViewTextBoxColumn1.DataPropertyName = "Qualification4"
+        Me.Qualification5DataGridViewTextBoxColumn1.DataPropertyName = "Qualification5"
         Me.Qualification5DataGridViewTextBoxColumn1.HeaderText = "Qualification5"
         Me.Qualification5DataGridViewTextBoxColumn1.MaxInputLength = 200
         Me.Qualification5DataGridViewTextBoxColumn1.Name = "Qualification5DataGridViewTextBoxColumn1"

@@ -20,7 +20,7 @@ Public Class GakurekiTests
                                                     form.TabControl1.SelectedIndex = 1
                                                     shown.Add(form.DataGridView2.Rows(0).Cells(0).Value)
                                                     form.TabControl1.SelectedIndex = 3
-                                                    Driver.Type(form.DataGridView11, "TOEIC 900")
+                                                    Driver.Type(form.DataGridView10, "TOEIC 900")
                                                     form.Button4.PerformClick()
                                                     Assert.Equal("Edited 2", Driver.Stored(New EducationTableAdapter(), "Education").Rows(1)("Education"))
                                                     Assert.Equal("TOEIC 900", Driver.Stored(New QualificationTableAdapter(), "Qualification").Rows(0)("Qualification1"))
