@@ -89,6 +89,7 @@ Partial Class BasicInfo
         '
         'BasicInfoBindingSource
         '
+        Me.BasicInfoBindingSource.AllowNew = False
         Me.BasicInfoBindingSource.DataMember = "BasicInfo"
         Me.BasicInfoBindingSource.DataSource = Me.EresumeDataSet
         '

@@ -195,6 +195,7 @@ Partial Class Gakureki
         '
         'EducationBindingSource2
         '
+        Me.EducationBindingSource2.AllowNew = False
         Me.EducationBindingSource2.DataMember = "Education"
         Me.EducationBindingSource2.DataSource = Me.EresumeDataSet
         '
@@ -509,6 +510,7 @@ Partial Class Gakureki
         '
         'QualificationBindingSource
         '
+        Me.QualificationBindingSource.AllowNew = False
         Me.QualificationBindingSource.DataMember = "Qualification"
         Me.QualificationBindingSource.DataSource = Me.EresumeDataSet
         '

@@ -56,6 +56,7 @@ Partial Class JobAssist
         '
         'JobDBBindingSource
         '
+        Me.JobDBBindingSource.AllowNew = False
         Me.JobDBBindingSource.DataMember = "JobDB"
         Me.JobDBBindingSource.DataSource = Me.EresumeDataSet
         '
@@ -108,7 +109,6 @@ Partial Class JobAssist
         '
         'DataGridView1
         '
-        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.AutoSizeRowsMode = System.Windows.Forms.DataGridViewAutoSizeRowsMode.AllCells
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopCenter

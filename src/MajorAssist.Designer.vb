@@ -40,7 +40,6 @@ Partial Class MajorAssist
         '
         'DataGridView1
         '
-        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.MajorJDataGridViewTextBoxColumn, Me.MajorEDataGridViewTextBoxColumn})
@@ -53,6 +52,7 @@ Partial Class MajorAssist
         '
         'MajorBindingSource
         '
+        Me.MajorBindingSource.AllowNew = False
         Me.MajorBindingSource.DataMember = "Major"
         Me.MajorBindingSource.DataSource = Me.EresumeDataSet
         '

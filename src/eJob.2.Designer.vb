@@ -241,6 +241,7 @@ Partial Class eJob
         '
         'JobBindingSource
         '
+        Me.JobBindingSource.AllowNew = False
         Me.JobBindingSource.DataMember = "Job"
         Me.JobBindingSource.DataSource = Me.EresumeDataSet
         '
@@ -830,6 +831,7 @@ Partial Class eJob
         '
         'JobBindingSource2
         '
+        Me.JobBindingSource2.AllowNew = False
         Me.JobBindingSource2.DataMember = "Job"
         Me.JobBindingSource2.DataSource = Me.EresumeDataSet
         '

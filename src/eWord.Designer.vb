@@ -50,7 +50,6 @@ Partial Class eWord
         '
         'DataGridView1
         '
-        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.AutoGenerateColumns = False
         DataGridViewCellStyle1.Alignment = System.Windows.Forms.DataGridViewContentAlignment.TopCenter
         DataGridViewCellStyle1.BackColor = System.Drawing.SystemColors.Control
@@ -85,6 +84,7 @@ Partial Class eWord
         '
         'VerbBindingSource
         '
+        Me.VerbBindingSource.AllowNew = False
         Me.VerbBindingSource.DataSource = Me.EresumeDataSet1BindingSource
         Me.VerbBindingSource.DataMember = "Verb"
         '

@@ -113,6 +113,11 @@ Namespace eresumeDataSetTableAdapters
         ''' Writes the added, changed and deleted rows of the table to the database.
         ''' </summary>
         Public Function Update(dataTable As DataTable) As Integer
+            ' A grid leaves the row that it edits open until the position moves; end that edit so
+            ' that it is written too.
+            For Each row As DataRow In dataTable.Rows
+                row.EndEdit()
+            Next
             Using connection As New OleDb.OleDbConnection(ConnectionString)
                 connection.Open()
                 Dim adapter As New OleDb.OleDbDataAdapter("SELECT * FROM " & tableName, connection)
