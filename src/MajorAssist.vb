@@ -11,6 +11,9 @@ Public Class MajorAssist
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         ' DataGridView のコンテンツをクリップボードにコピー
-        Clipboard.SetDataObject(DataGridView1.GetClipboardContent())
+        Dim content As DataObject = DataGridView1.GetClipboardContent()
+        If content IsNot Nothing Then
+            Clipboard.SetDataObject(content)
+        End If
     End Sub
 End Class

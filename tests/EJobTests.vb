@@ -44,6 +44,7 @@ Public Class EJobTests
                        Application.DoEvents()
                        Dim assist As JobAssist = Application.OpenForms.OfType(Of JobAssist).Single()
                        assist.DataGridView1.ClearSelection()
+                       assist.Button1.PerformClick()
                        assist.DataGridView1.Rows(2).Cells(1).Selected = True
                        assist.Button1.PerformClick()
                        Assert.Equal("Prepared monthly and annual financial statements.", Clipboard.GetText())

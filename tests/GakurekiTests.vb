@@ -50,6 +50,7 @@ Public Class GakurekiTests
                        Assert.Equal(6, assist.EresumeDataSet.Major.Rows.Count)
                        Assert.Equal("Faculty of Law", assist.DataGridView1.Rows(1).Cells(1).Value)
                        assist.DataGridView1.ClearSelection()
+                       assist.Button1.PerformClick()
                        assist.DataGridView1.Rows(1).Cells(1).Selected = True
                        assist.Button1.PerformClick()
                        Assert.Equal("Faculty of Law", Clipboard.GetText())
