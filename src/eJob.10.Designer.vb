@@ -453,7 +453,7 @@ Partial Class eJob
         Me.DataGridView187.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView187.ColumnHeadersVisible = False
         Me.DataGridView187.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn342})
-        Me.DataGridView187.DataSource = Me.JobBindingSource2
+        Me.DataGridView187.DataSource = Me.JobBindingSource
         Me.DataGridView187.Location = New System.Drawing.Point(304, 91)
         Me.DataGridView187.Name = "DataGridView187"
         Me.DataGridView187.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None

@@ -808,7 +808,7 @@ Partial Class eJob
         Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView4.ColumnHeadersVisible = False
         Me.DataGridView4.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.EndDataGridViewTextBoxColumn})
-        Me.DataGridView4.DataSource = Me.JobBindingSource2
+        Me.DataGridView4.DataSource = Me.JobBindingSource
         Me.DataGridView4.Location = New System.Drawing.Point(301, 93)
         Me.DataGridView4.Name = "DataGridView4"
         Me.DataGridView4.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None

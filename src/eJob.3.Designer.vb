@@ -822,7 +822,7 @@ Partial Class eJob
         Me.DataGridView35.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView35.ColumnHeadersVisible = False
         Me.DataGridView35.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn17})
-        Me.DataGridView35.DataSource = Me.JobBindingSource2
+        Me.DataGridView35.DataSource = Me.JobBindingSource
         Me.DataGridView35.Location = New System.Drawing.Point(306, 92)
         Me.DataGridView35.Name = "DataGridView35"
         Me.DataGridView35.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None

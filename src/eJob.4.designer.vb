@@ -781,7 +781,7 @@ Partial Class eJob
         Me.DataGridView54.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView54.ColumnHeadersVisible = false
         Me.DataGridView54.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn58})
-        Me.DataGridView54.DataSource = Me.JobBindingSource2
+        Me.DataGridView54.DataSource = Me.JobBindingSource
         Me.DataGridView54.Location = New System.Drawing.Point(304, 90)
         Me.DataGridView54.Name = "DataGridView54"
         Me.DataGridView54.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None

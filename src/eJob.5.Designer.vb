@@ -662,7 +662,7 @@ Partial Class eJob
         Me.DataGridView92.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView92.ColumnHeadersVisible = False
         Me.DataGridView92.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn139})
-        Me.DataGridView92.DataSource = Me.JobBindingSource2
+        Me.DataGridView92.DataSource = Me.JobBindingSource
         Me.DataGridView92.Location = New System.Drawing.Point(303, 91)
         Me.DataGridView92.Name = "DataGridView92"
         Me.DataGridView92.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None

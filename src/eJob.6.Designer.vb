@@ -610,7 +610,7 @@ Partial Class eJob
         Me.DataGridView111.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView111.ColumnHeadersVisible = False
         Me.DataGridView111.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn180})
-        Me.DataGridView111.DataSource = Me.JobBindingSource2
+        Me.DataGridView111.DataSource = Me.JobBindingSource
         Me.DataGridView111.Location = New System.Drawing.Point(305, 90)
         Me.DataGridView111.Name = "DataGridView111"
         Me.DataGridView111.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None

@@ -557,7 +557,7 @@ Partial Class eJob
         Me.DataGridView130.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView130.ColumnHeadersVisible = False
         Me.DataGridView130.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn221})
-        Me.DataGridView130.DataSource = Me.JobBindingSource2
+        Me.DataGridView130.DataSource = Me.JobBindingSource
         Me.DataGridView130.Location = New System.Drawing.Point(306, 89)
         Me.DataGridView130.Name = "DataGridView130"
         Me.DataGridView130.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None

@@ -530,7 +530,7 @@ Partial Class eJob
         Me.DataGridView149.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView149.ColumnHeadersVisible = False
         Me.DataGridView149.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn262})
-        Me.DataGridView149.DataSource = Me.JobBindingSource2
+        Me.DataGridView149.DataSource = Me.JobBindingSource
         Me.DataGridView149.Location = New System.Drawing.Point(305, 90)
         Me.DataGridView149.Name = "DataGridView149"
         Me.DataGridView149.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None

@@ -501,7 +501,7 @@ Partial Class eJob
         Me.DataGridView168.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView168.ColumnHeadersVisible = False
         Me.DataGridView168.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn303})
-        Me.DataGridView168.DataSource = Me.JobBindingSource2
+        Me.DataGridView168.DataSource = Me.JobBindingSource
         Me.DataGridView168.Location = New System.Drawing.Point(304, 90)
         Me.DataGridView168.Name = "DataGridView168"
         Me.DataGridView168.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None

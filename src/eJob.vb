@@ -709,7 +709,7 @@ Partial Public Class eJob
         Me.DataGridView73.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView73.ColumnHeadersVisible = False
         Me.DataGridView73.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn99})
-        Me.DataGridView73.DataSource = Me.JobBindingSource2
+        Me.DataGridView73.DataSource = Me.JobBindingSource
         Me.DataGridView73.Location = New System.Drawing.Point(304, 88)
         Me.DataGridView73.Name = "DataGridView73"
         Me.DataGridView73.RowHeadersBorderStyle = System.Windows.Forms.DataGridViewHeaderBorderStyle.None
@@ -994,7 +994,7 @@ Partial Public Class eJob
         '先に修正内容を保存する必要あり
         Me.JobTableAdapter.Update(Me.EresumeDataSet.Job)
 
-        ' Every grid binds to JobBindingSource or JobBindingSource2 over the one Job table, so
+        ' Every grid binds to JobBindingSource over the one Job table, so
         ' tab N shows Job row N once it is loaded alone.
         Me.JobTableAdapter.FillByID(Me.EresumeDataSet.Job, TabControl1.SelectedIndex + 1)
     End Sub
