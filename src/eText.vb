@@ -40,9 +40,10 @@ Public Class eText
         dscm = dst.Tables("t_BasicInfo")
 
         ' Column 1 of the first BasicInfo row becomes the 18-point bold, centered top line.
-        Me.RichTextBox1.AppendText(dscm.Rows(0).Item(1))
-        strValue = dscm.Rows(0).Item(1)
-        Dim strChk As String = dscm.Rows(0).Item(1)
+        ' A field left empty is null; & "" reads it as empty text.
+        Me.RichTextBox1.AppendText(dscm.Rows(0).Item(1) & "")
+        strValue = dscm.Rows(0).Item(1) & ""
+        Dim strChk As String = dscm.Rows(0).Item(1) & ""
         ' LastIndexOf finds the copy that was just appended, so earlier identical text keeps its
         ' own formatting. The font and alignment below apply only to this selection.
         Dim intPoint As Integer = RichTextBox1.Text.LastIndexOf(strChk)
@@ -56,9 +57,9 @@ Public Class eText
         Me.RichTextBox1.AppendText(vbCrLf)
         Me.RichTextBox1.AppendText(vbCrLf)
 
-        Me.RichTextBox1.AppendText(dscm.Rows(0).Item(2))
+        Me.RichTextBox1.AppendText(dscm.Rows(0).Item(2) & "")
 
-        strChk = dscm.Rows(0).Item(2)
+        strChk = dscm.Rows(0).Item(2) & ""
         intPoint = RichTextBox1.Text.LastIndexOf(strChk)
         If intPoint > -1 Then
             RichTextBox1.SelectionStart = intPoint
@@ -83,9 +84,9 @@ Public Class eText
         Me.RichTextBox1.SelectionAlignment = HorizontalAlignment.Center
         Me.RichTextBox1.AppendText(vbCrLf)
 
-        Me.RichTextBox1.AppendText(dscm.Rows(0).Item(4))
+        Me.RichTextBox1.AppendText(dscm.Rows(0).Item(4) & "")
 
-        strChk = dscm.Rows(0).Item(4)
+        strChk = dscm.Rows(0).Item(4) & ""
         intPoint = RichTextBox1.Text.LastIndexOf(strChk)
         If intPoint > -1 Then
             RichTextBox1.SelectionStart = intPoint
@@ -139,9 +140,9 @@ Public Class eText
                 Me.RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
                 Me.RichTextBox1.AppendText(vbCrLf)
 
-                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(4))
+                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(4) & "")
 
-                strChk = dscm.Rows(I).Item(4)
+                strChk = dscm.Rows(I).Item(4) & ""
                 intPoint = RichTextBox1.Text.LastIndexOf(strChk)
                 If intPoint > -1 Then
                     RichTextBox1.SelectionStart = intPoint
@@ -154,7 +155,7 @@ Public Class eText
                 ' The padding width counts the title plus the date range as one string. With a
                 ' 20-character title and dates "2010" and "2015", that is 20 + 4 + 3 + 4 = 31
                 ' characters, so 39 spaces are added and the date range ends at character 70.
-                jLen = Len(dscm.Rows(I).Item(4) + dscm.Rows(I).Item(1) + " - " + dscm.Rows(I).Item(2))
+                jLen = Len(dscm.Rows(I).Item(4) & dscm.Rows(I).Item(1) & " - " & dscm.Rows(I).Item(2))
 
 
                 jLen = 70 - jLen
@@ -171,9 +172,9 @@ Public Class eText
                     End If
                 Loop
 
-                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(1))
+                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(1) & "")
                 Me.RichTextBox1.AppendText(" - ")
-                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(2))
+                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(2) & "")
 
 
                 strChk = dscm.Rows(I).Item(1) + " - " + dscm.Rows(I).Item(2)
@@ -232,7 +233,7 @@ Public Class eText
         ' row is printed only when column 1 is not null.
         For I = 0 To 2
             If Not IsDBNull(dscm.Rows(I).Item(1)) Then
-                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(2))
+                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(2) & "")
                 Me.RichTextBox1.AppendText(vbCrLf)
                 Me.RichTextBox1.AppendText(dscm.Rows(I).Item(1) + ", " + dscm.Rows(I).Item(3))
                 Me.RichTextBox1.AppendText(vbCrLf)
@@ -256,8 +257,8 @@ Public Class eText
 
         Me.RichTextBox1.AppendText("- Qualification -")
         ' The heading text is always appended. It gets the 16-point bold, centered style only when
-        ' the first qualification column is filled.
-        If Not IsDBNull(dscm.Rows(0).Item(1)) Then
+        ' a qualification column is filled.
+        If dscm.Rows(0).ItemArray.Skip(1).Any(Function(value) Not IsDBNull(value)) Then
 
             strChk = "- Qualification -"
 

@@ -21,7 +21,7 @@ Public Class ResumeTests
                        Driver.Store(New BasicInfoTableAdapter(), "BasicInfo", Sub(table) table.Rows(0).ItemArray = {1, "Taro Yamada", "1-1-1 Shinagawa-ku, Tokyo", "03-1234-5678", "taro@example.com"})
                        Driver.Store(New JobTableAdapter(), "Job", Sub(table)
                                                                       table.Rows(0).ItemArray = {1, "2010", "2015", "Acme Corp", "Sales Manager", "Led a team of five.", "Grew sales by 20%."}
-                                                                      table.Rows(2).ItemArray = {3, "2015", "2020", "Beta Inc", "Director", "Opened two offices."}
+                                                                      table.Rows(2).ItemArray = {3, "2015", Nothing, "Beta Inc", "Director", "Opened two offices."}
                                                                   End Sub)
                        Driver.Store(New EducationTableAdapter(), "Education", Sub(table) table.Rows(0).ItemArray = {1, "Keio University", "Bachelor of Economics", "2010"})
                        Driver.Store(New QualificationTableAdapter(), "Qualification", Sub(table) table.Rows(0).ItemArray = {1, "TOEIC 900", "Driver's license"})
@@ -45,7 +45,7 @@ Public Class ResumeTests
                    End Sub)
         Assert.Equal({"Taro Yamada", "1-1-1 Shinagawa-ku, Tokyo", "TEL: 03-1234-5678", "taro@example.com", "- Experience -",
                       "Acme Corp", "Sales Manager" & Space(46) & "2010 - 2015", "- Led a team of five.", "- Grew sales by 20%.",
-                      "Beta Inc", "Director" & Space(51) & "2015 - 2020", "- Opened two offices.",
+                      "Beta Inc", "Director" & Space(55) & "2015 - ", "- Opened two offices.",
                       "- Education -", "Bachelor of Economics", "Keio University, 2010",
                       "- Qualification -", "TOEIC 900", "Driver's license"},
                      text.Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries))
