@@ -2,9 +2,9 @@ Imports System.Windows.Forms
 
 Public Class MajorAssist
     ''' <summary>
-    ''' Wired by Handles MyBase.Load despite its name; Fill replaces any rows already in Major.
+    ''' Fill replaces any rows already in Major.
     ''' </summary>
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MajorAssist_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.MajorTableAdapter.Fill(Me.EresumeDataSet.Major)
 
     End Sub
