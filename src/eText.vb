@@ -1,8 +1,8 @@
 Imports System.Data.OleDb
 Public Class eText
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim Obj2 As New SaveFileDialog
-        With Obj2
+        Dim saveDialog As New SaveFileDialog
+        With saveDialog
             .FileName = "myresume.doc"
             .InitialDirectory = "C:\"
             .Filter = "Docファイル(*.doc;*.doc)|*.doc;*.doc|すべてのファイル(*.*)|*.*"
@@ -12,38 +12,36 @@ Public Class eText
             .RestoreDirectory = True
             .OverwritePrompt = True
             .CheckPathExists = True
-            .OverwritePrompt = True
         End With
-        If Obj2.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If saveDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' RichNoOleObjs writes rich text without embedded objects. Word opens it even though
             ' the default name ends in .doc.
-            Me.RichTextBox1.SaveFile(Obj2.FileName, RichTextBoxStreamType.RichNoOleObjs)
+            Me.RichTextBox1.SaveFile(saveDialog.FileName, RichTextBoxStreamType.RichNoOleObjs)
             MsgBox("保存されました。", vbOKOnly, "ええレジメ")
         End If
     End Sub
 
     Private Sub eText_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim dst As DataSet, dscm As DataTable
-        Dim Cnm As OleDbConnection, I As Integer, J As Integer, iLen As Integer, jLen As Integer, k As Integer, strValue As String
+        Dim dst As DataSet, table As DataTable
+        Dim connection As OleDbConnection, I As Integer, J As Integer, jLen As Integer
         MsgBox("履歴書生成を開始します。多少時間がかかることがあります。")
-        Cnm = New OleDbConnection
+        connection = New OleDbConnection
         dst = New DataSet("BasicInfo")
         ' |DataDirectory| resolves to the application's data directory at run time.
-        Cnm.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\eresume.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
-        Cnm.Open()
+        connection.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\eresume.mdb;Persist Security Info=True;Jet OLEDB:Database Password=YOUR_DB_PASSWORD"
+        connection.Open()
         ' Starts with a blank line so the first heading is not at the very top edge.
         Me.RichTextBox1.AppendText(vbCrLf)
 
         '************基本情報*******************
-        Dim dora As OleDbDataAdapter = New OleDbDataAdapter("Select * from BasicInfo", Cnm)
-        dora.Fill(dst, "t_BasicInfo")
-        dscm = dst.Tables("t_BasicInfo")
+        Dim adapter As OleDbDataAdapter = New OleDbDataAdapter("Select * from BasicInfo", connection)
+        adapter.Fill(dst, "t_BasicInfo")
+        table = dst.Tables("t_BasicInfo")
 
         ' Column 1 of the first BasicInfo row becomes the 18-point bold, centered top line.
         ' A field left empty is null; & "" reads it as empty text.
-        Me.RichTextBox1.AppendText(dscm.Rows(0).Item(1) & "")
-        strValue = dscm.Rows(0).Item(1) & ""
-        Dim strChk As String = dscm.Rows(0).Item(1) & ""
+        Me.RichTextBox1.AppendText(table.Rows(0).Item(1) & "")
+        Dim strChk As String = table.Rows(0).Item(1) & ""
         ' LastIndexOf finds the copy that was just appended, so earlier identical text keeps its
         ' own formatting. The font and alignment below apply only to this selection.
         Dim intPoint As Integer = RichTextBox1.Text.LastIndexOf(strChk)
@@ -57,9 +55,9 @@ Public Class eText
         Me.RichTextBox1.AppendText(vbCrLf)
         Me.RichTextBox1.AppendText(vbCrLf)
 
-        Me.RichTextBox1.AppendText(dscm.Rows(0).Item(2) & "")
+        Me.RichTextBox1.AppendText(table.Rows(0).Item(2) & "")
 
-        strChk = dscm.Rows(0).Item(2) & ""
+        strChk = table.Rows(0).Item(2) & ""
         intPoint = RichTextBox1.Text.LastIndexOf(strChk)
         If intPoint > -1 Then
             RichTextBox1.SelectionStart = intPoint
@@ -71,9 +69,9 @@ Public Class eText
         Me.RichTextBox1.AppendText(vbCrLf)
 
         ' The "TEL: " prefix is part of the search string below, so both must change together.
-        Me.RichTextBox1.AppendText("TEL: " & dscm.Rows(0).Item(3))
+        Me.RichTextBox1.AppendText("TEL: " & table.Rows(0).Item(3))
 
-        strChk = "TEL: " & dscm.Rows(0).Item(3)
+        strChk = "TEL: " & table.Rows(0).Item(3)
         intPoint = RichTextBox1.Text.LastIndexOf(strChk)
         If intPoint > -1 Then
             RichTextBox1.SelectionStart = intPoint
@@ -84,9 +82,9 @@ Public Class eText
         Me.RichTextBox1.SelectionAlignment = HorizontalAlignment.Center
         Me.RichTextBox1.AppendText(vbCrLf)
 
-        Me.RichTextBox1.AppendText(dscm.Rows(0).Item(4) & "")
+        Me.RichTextBox1.AppendText(table.Rows(0).Item(4) & "")
 
-        strChk = dscm.Rows(0).Item(4) & ""
+        strChk = table.Rows(0).Item(4) & ""
         intPoint = RichTextBox1.Text.LastIndexOf(strChk)
         If intPoint > -1 Then
             RichTextBox1.SelectionStart = intPoint
@@ -118,18 +116,18 @@ Public Class eText
 
         '*************職歴**************
 
-        dora = New OleDbDataAdapter("Select * from Job", Cnm)
+        adapter = New OleDbDataAdapter("Select * from Job", connection)
 
-        dora.Fill(dst, "t_Job")
-        dscm = dst.Tables("t_Job")
+        adapter.Fill(dst, "t_Job")
+        table = dst.Tables("t_Job")
         ' Rows 0 to 9 are read by index, so the Job table must hold at least ten rows. Rows whose
         ' column 3 is null are skipped.
         For I = 0 To 9
-            If Not IsDBNull(dscm.Rows(I).Item(3)) Then
+            If Not IsDBNull(table.Rows(I).Item(3)) Then
 
-                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(3))
+                Me.RichTextBox1.AppendText(table.Rows(I).Item(3))
 
-                strChk = dscm.Rows(I).Item(3)
+                strChk = table.Rows(I).Item(3)
                 intPoint = RichTextBox1.Text.LastIndexOf(strChk)
                 If intPoint > -1 Then
                     RichTextBox1.SelectionStart = intPoint
@@ -140,9 +138,9 @@ Public Class eText
                 Me.RichTextBox1.SelectionAlignment = HorizontalAlignment.Left
                 Me.RichTextBox1.AppendText(vbCrLf)
 
-                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(4) & "")
+                Me.RichTextBox1.AppendText(table.Rows(I).Item(4) & "")
 
-                strChk = dscm.Rows(I).Item(4) & ""
+                strChk = table.Rows(I).Item(4) & ""
                 intPoint = RichTextBox1.Text.LastIndexOf(strChk)
                 If intPoint > -1 Then
                     RichTextBox1.SelectionStart = intPoint
@@ -155,7 +153,7 @@ Public Class eText
                 ' The padding width counts the title plus the date range as one string. With a
                 ' 20-character title and dates "2010" and "2015", that is 20 + 4 + 3 + 4 = 31
                 ' characters, so 39 spaces are added and the date range ends at character 70.
-                jLen = Len(dscm.Rows(I).Item(4) & dscm.Rows(I).Item(1) & " - " & dscm.Rows(I).Item(2))
+                jLen = Len(table.Rows(I).Item(4) & table.Rows(I).Item(1) & " - " & table.Rows(I).Item(2))
 
 
                 jLen = 70 - jLen
@@ -172,12 +170,12 @@ Public Class eText
                     End If
                 Loop
 
-                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(1) & "")
+                Me.RichTextBox1.AppendText(table.Rows(I).Item(1) & "")
                 Me.RichTextBox1.AppendText(" - ")
-                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(2) & "")
+                Me.RichTextBox1.AppendText(table.Rows(I).Item(2) & "")
 
 
-                strChk = dscm.Rows(I).Item(1) + " - " + dscm.Rows(I).Item(2)
+                strChk = table.Rows(I).Item(1) + " - " + table.Rows(I).Item(2)
                 intPoint = RichTextBox1.Text.LastIndexOf(strChk)
                 If intPoint > -1 Then
                     RichTextBox1.SelectionStart = intPoint
@@ -194,8 +192,8 @@ Public Class eText
                 Do While J < 15
                     ' Columns 5 through 19 hold up to fifteen bullet lines for one job. Null
                     ' columns are left out without a blank line.
-                    If Not IsDBNull(dscm.Rows(I).Item(5 + J)) Then
-                        Me.RichTextBox1.AppendText("- " + dscm.Rows(I).Item(5 + J))
+                    If Not IsDBNull(table.Rows(I).Item(5 + J)) Then
+                        Me.RichTextBox1.AppendText("- " + table.Rows(I).Item(5 + J))
                         Me.RichTextBox1.AppendText(vbCrLf)
                     End If
                     J = J + 1
@@ -226,16 +224,16 @@ Public Class eText
 
         '*************学歴**************
 
-        dora = New OleDbDataAdapter("Select * from Education", Cnm)
-        dora.Fill(dst, "t_Education")
-        dscm = dst.Tables("t_Education")
+        adapter = New OleDbDataAdapter("Select * from Education", connection)
+        adapter.Fill(dst, "t_Education")
+        table = dst.Tables("t_Education")
         ' Rows 0 to 2 are read by index, so the Education table must hold at least three rows. A
         ' row is printed only when column 1 is not null.
         For I = 0 To 2
-            If Not IsDBNull(dscm.Rows(I).Item(1)) Then
-                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(2) & "")
+            If Not IsDBNull(table.Rows(I).Item(1)) Then
+                Me.RichTextBox1.AppendText(table.Rows(I).Item(2) & "")
                 Me.RichTextBox1.AppendText(vbCrLf)
-                Me.RichTextBox1.AppendText(dscm.Rows(I).Item(1) + ", " + dscm.Rows(I).Item(3))
+                Me.RichTextBox1.AppendText(table.Rows(I).Item(1) + ", " + table.Rows(I).Item(3))
                 Me.RichTextBox1.AppendText(vbCrLf)
                 Me.RichTextBox1.AppendText(vbCrLf)
             End If
@@ -250,15 +248,15 @@ Public Class eText
 
         '*************資格**************
 
-        dora = New OleDbDataAdapter("Select * from Qualification", Cnm)
+        adapter = New OleDbDataAdapter("Select * from Qualification", connection)
 
-        dora.Fill(dst, "t_Qualification")
-        dscm = dst.Tables("t_Qualification")
+        adapter.Fill(dst, "t_Qualification")
+        table = dst.Tables("t_Qualification")
 
         Me.RichTextBox1.AppendText("- Qualification -")
         ' The heading text is always appended. It gets the 16-point bold, centered style only when
         ' a qualification column is filled.
-        If dscm.Rows(0).ItemArray.Skip(1).Any(Function(value) Not IsDBNull(value)) Then
+        If table.Rows(0).ItemArray.Skip(1).Any(Function(value) Not IsDBNull(value)) Then
 
             strChk = "- Qualification -"
 
@@ -275,8 +273,8 @@ Public Class eText
         End If
         ' All qualifications come from columns 1 to 5 of the first row. Null columns are skipped.
         For I = 1 To 5
-            If Not IsDBNull(dscm.Rows(0).Item(I)) Then
-                Me.RichTextBox1.AppendText(dscm.Rows(0).Item(I))
+            If Not IsDBNull(table.Rows(0).Item(I)) Then
+                Me.RichTextBox1.AppendText(table.Rows(0).Item(I))
                 Me.RichTextBox1.AppendText(vbCrLf)
                 Me.RichTextBox1.AppendText(vbCrLf)
             End If
@@ -294,7 +292,7 @@ Public Class eText
         RichTextBox1.Focus()
         RichTextBox1.ScrollToCaret()
 
-        Cnm.Close()
+        connection.Close()
         MsgBox("生成されました。保存をクリックし、Microsoft WordやGoogle Document等でご編集ください。", vbOKOnly, "ええレジメ")
     End Sub
 End Class
